@@ -18,4 +18,15 @@ Partial Public NotInheritable Class ImportDialog
 
     End Sub
 
+    Private Sub ImportDialog_Load(ByVal sender As Object, ByVal e As EventArgs)
+        cmb_ide.SelectedIndex = 0
+        cmb_quantity.SelectedIndex = 0
+        pnl_questions.Visible = True
+        pnl_results.Visible = False
+    End Sub
+
+    Private Sub ImportDialog_LocationChanged(ByVal sender As Object, ByVal e As EventArgs)
+        quantityTip.Hide(cmb_quantity)
+    End Sub
+
 End Class

@@ -14,6 +14,24 @@ Partial Public NotInheritable Class LicenseDialog
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel With {.Dock = DockStyle.Top, .Height = 40}
+        Me.Label1 = New System.Windows.Forms.Label With {.Text = "License information", .Left = 10, .Top = 10, .Width = 300}
+        Me.Label3 = New System.Windows.Forms.Label With {.Text = "Version:", .Left = 10, .Top = 50}
+        Me.lbl_version = New System.Windows.Forms.Label With {.Left = 120, .Top = 50, .Width = 250}
+        Me.Label2 = New System.Windows.Forms.Label With {.Text = "Product key:", .Left = 10, .Top = 80}
+        Me.lbl_currentCode = New System.Windows.Forms.Label With {.Left = 120, .Top = 80, .Width = 250}
+        Me.Panel4 = New System.Windows.Forms.Panel With {.Left = 10, .Top = 110, .Size = New Size(360, 30)}
+        Me.txtb_license = New System.Windows.Forms.TextBox With {.Width = 350}
+        Me.btn_close = New DevComponents.DotNetBar.ButtonX With {.Text = "Close", .Left = 290, .Top = 150, .DialogResult = DialogResult.Cancel}
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel4.Controls.Add(Me.txtb_license)
+        Me.ClientSize = New Size(380, 185)
+        Me.Controls.AddRange(New Control() {Me.Panel1, Me.Label3, Me.lbl_version, Me.Label2, Me.lbl_currentCode, Me.Panel4, Me.btn_close})
+        Me.Text = "License"
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -14,4 +14,9 @@ Partial Public NotInheritable Class LicenseDialog
         AddHandler Me.Load, AddressOf LicenseDialog_Load
 
     End Sub
+    Private Sub LicenseDialog_Load(ByVal sender As Object, ByVal e As EventArgs)
+        lbl_version.Text = My.Application.Info.Version.ToString()
+        lbl_currentCode.Text = productKey
+        Panel4.Visible = False
+    End Sub
 End Class

@@ -17,6 +17,45 @@ Partial Class SnippetEditorForm
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
 
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ribbon_main = New DevComponents.DotNetBar.RibbonControl With {.Dock = DockStyle.Top, .Height = 80}
+        Me.ribbon_pnl_home = New DevComponents.DotNetBar.RibbonPanel With {.Text = "Home"}
+        Me.RibbonBar3 = New DevComponents.DotNetBar.RibbonBar With {.Text = "Search", .Dock = DockStyle.Fill}
+        Me.ribbon_search_btn_search = New DevComponents.DotNetBar.ButtonItem With {.Text = "Search", .AutoSize = True}
+        Me.ribbon_pnl_import = New DevComponents.DotNetBar.RibbonPanel With {.Text = "Import"}
+        Me.ribbon_pnl_web = New DevComponents.DotNetBar.RibbonPanel With {.Text = "Web"}
+        Me.ribbon_pnl_settings = New DevComponents.DotNetBar.RibbonPanel With {.Text = "Settings"}
+        Me.RibbonBar10 = New DevComponents.DotNetBar.RibbonBar With {.Text = "Library location", .Dock = DockStyle.Fill}
+        Me.ribbon_settings_location_txtb_libraryLocation = New DevComponents.DotNetBar.TextBoxItem With {.Width = 400, .ReadOnly = True}
+        Me.ribbon_pnl_help = New DevComponents.DotNetBar.RibbonPanel With {.Text = "Help"}
+        Me.RibbonBar18 = New DevComponents.DotNetBar.RibbonBar With {.Text = "Help", .Dock = DockStyle.Fill}
+        Me.ribbon_help_help_btn_updates = New DevComponents.DotNetBar.ButtonItem With {.Text = "Updates", .AutoSize = True}
+        Me.ribbon_help_help_btn_license = New DevComponents.DotNetBar.ButtonItem With {.Text = "License", .AutoSize = True}
+        Me.ribbon_help_help_btn_about = New DevComponents.DotNetBar.ButtonItem With {.Text = "About", .AutoSize = True}
+        Me.pnl_status = New System.Windows.Forms.Panel With {.Dock = DockStyle.Bottom, .Height = 22}
+        Me.status_general = New System.Windows.Forms.Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft}
+        Me.pnl_body = New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill}
+        Me.pnl_exp_tree = New DevComponents.DotNetBar.ExpandablePanel With {.Dock = DockStyle.Left, .Width = 220}
+        Me.trv_snippets = New SnippetTree With {.Dock = DockStyle.Fill}
+        Me.splitter_tree = New DevComponents.DotNetBar.ExpandableSplitter With {.Dock = DockStyle.Left}
+        Me.codeBox = New ICSharpCode.TextEditor.TextEditorControl With {.Dock = DockStyle.Fill}
+        Me.RibbonBar3.Controls.Add(Me.ribbon_search_btn_search)
+        Me.ribbon_pnl_home.Controls.Add(Me.RibbonBar3)
+        Me.RibbonBar10.Controls.Add(Me.ribbon_settings_location_txtb_libraryLocation)
+        Me.ribbon_pnl_settings.Controls.Add(Me.RibbonBar10)
+        Me.RibbonBar18.Controls.AddRange(New Control() {Me.ribbon_help_help_btn_updates, Me.ribbon_help_help_btn_license, Me.ribbon_help_help_btn_about})
+        Me.ribbon_pnl_help.Controls.Add(Me.RibbonBar18)
+        Me.ribbon_main.Controls.AddRange(New Control() {Me.ribbon_pnl_home, Me.ribbon_pnl_import, Me.ribbon_pnl_web, Me.ribbon_pnl_settings, Me.ribbon_pnl_help})
+        Me.pnl_status.Controls.Add(Me.status_general)
+        Me.pnl_exp_tree.Controls.Add(Me.trv_snippets)
+        Me.pnl_body.Controls.AddRange(New Control() {Me.codeBox, Me.splitter_tree, Me.pnl_exp_tree})
+        Me.ClientSize = New Size(800, 560)
+        Me.Controls.AddRange(New Control() {Me.pnl_body, Me.pnl_status, Me.ribbon_main})
+        Me.Text = "Snippet Editor"
+    End Sub
+
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents loadTimer As System.Windows.Forms.Timer
     Friend WithEvents smallList16 As System.Windows.Forms.ImageList

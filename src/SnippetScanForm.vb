@@ -59,4 +59,29 @@ Public NotInheritable Class SnippetScanForm
         End Get
     End Property
 
+    Private Sub SnippetScanForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        bw_local.RunWorkerAsync(SourceKind.Local)
+        If Settings.SnipplrKey = "" Then
+            lbl_result_snipplr.Text = "no account"
+        Else
+            lbl_task_snipplr.Text = TaskPhase.Running.ToString()
+            bw_snipplr.RunWorkerAsync(SourceKind.Snipplr)
+        End If
+    End Sub
+
+    Private Sub bw_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bw_local.DoWork, bw_snipplr.DoWork
+        e.Result = _scanner.Scan(CType(e.Argument, SourceKind))
+    End Sub
+
+    Private Sub bw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_local.RunWorkerCompleted, bw_snipplr.RunWorkerCompleted
+        Dim result As String = If(e.Error Is Nothing, CStr(e.Result), e.Error.Message)
+        If sender Is bw_local Then
+            lbl_result_local.Text = result
+        Else
+            lbl_task_snipplr.Text = If(e.Error Is Nothing, TaskPhase.Succeeded, TaskPhase.Failed).ToString()
+            lbl_result_snipplr.Text = result
+        End If
+        btn_ok.Enabled = Not bw_local.IsBusy AndAlso Not bw_snipplr.IsBusy
+    End Sub
+
 End Class

@@ -17,6 +17,26 @@ Partial Public NotInheritable Class SnippetSearchDialog
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnl_search = New System.Windows.Forms.Panel With {.Dock = DockStyle.Top, .Height = 34}
+        Me.txtb_search = New System.Windows.Forms.TextBox With {.Left = 8, .Top = 6, .Width = 230}
+        Me.btn_search = New DevComponents.DotNetBar.ButtonX With {.Text = "Search", .Left = 245, .Top = 5}
+        Me.trv_snippets = New SnippetTree With {.Dock = DockStyle.Fill}
+        Me.pnl_wait = New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill}
+        Me.Label2 = New System.Windows.Forms.Label With {.Text = "Searching...", .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
+        Me.Panel2 = New System.Windows.Forms.Panel With {.Dock = DockStyle.Bottom, .Height = 34}
+        Me.btn_cancel = New DevComponents.DotNetBar.ButtonX With {.Text = "Close", .Left = 245, .Top = 5, .DialogResult = DialogResult.Cancel}
+        Me.searchWorker = New System.ComponentModel.BackgroundWorker()
+        Me.pnl_search.Controls.AddRange(New Control() {Me.txtb_search, Me.btn_search})
+        Me.pnl_wait.Controls.Add(Me.Label2)
+        Me.Panel2.Controls.Add(Me.btn_cancel)
+        Me.AcceptButton = Me.btn_search
+        Me.ClientSize = New Size(330, 300)
+        Me.Controls.AddRange(New Control() {Me.pnl_wait, Me.trv_snippets, Me.Panel2, Me.pnl_search})
+        Me.Text = "Search"
+    End Sub
+
     Friend WithEvents pnl_search As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents btn_cancel As DevComponents.DotNetBar.ButtonX

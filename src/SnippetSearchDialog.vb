@@ -27,4 +27,23 @@ Partial Public NotInheritable Class SnippetSearchDialog
     End Property
 
 
+    Private Sub SnippetSearchDialog_Load(ByVal sender As Object, ByVal e As EventArgs)
+        trv_snippets.ShowSnippets(SnippetTree.FindSnippets(""))
+        pnl_wait.Visible = False
+    End Sub
+
+    Private Sub btn_search_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_search.Click
+        pnl_wait.Visible = True
+        searchWorker.RunWorkerAsync(txtb_search.Text)
+    End Sub
+
+    Private Sub searchWorker_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles searchWorker.DoWork
+        e.Result = SnippetTree.FindSnippets(CStr(e.Argument))
+    End Sub
+
+    Private Sub searchWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles searchWorker.RunWorkerCompleted
+        trv_snippets.ShowSnippets(CType(e.Result, String()))
+        pnl_wait.Visible = False
+    End Sub
+
 End Class

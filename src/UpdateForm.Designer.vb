@@ -14,6 +14,18 @@ Partial Class UpdateForm
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lbl_result = New System.Windows.Forms.Label With {.Text = "Checking for updates...", .Dock = DockStyle.Top, .Height = 30}
+        Me.txtb_notes = New System.Windows.Forms.RichTextBox With {.Dock = DockStyle.Fill, .ReadOnly = True}
+        Me.btn_close = New DevComponents.DotNetBar.ButtonX With {.Text = "Close", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.Cancel}
+        Me.bw_version = New System.ComponentModel.BackgroundWorker()
+        Me.bw_download = New System.ComponentModel.BackgroundWorker()
+        Me.ClientSize = New Size(400, 240)
+        Me.Controls.AddRange(New Control() {Me.txtb_notes, Me.btn_close, Me.lbl_result})
+        Me.Text = "Updates"
+    End Sub
+
     Friend WithEvents btn_no As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btn_yes As DevComponents.DotNetBar.ButtonX
     Friend WithEvents lbl_testRelease As System.Windows.Forms.Label

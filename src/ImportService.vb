@@ -1,0 +1,2 @@
+Friend Class ImportService
+End Class

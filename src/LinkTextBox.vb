@@ -1,0 +1,3 @@
+Public Class LinkTextBox
+    Inherits TextBox
+End Class

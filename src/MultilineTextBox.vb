@@ -1,0 +1,7 @@
+Public Class MultilineTextBox
+    Inherits TextBox
+
+    Public Sub New()
+        Multiline = True
+    End Sub
+End Class

@@ -1,0 +1,2 @@
+Friend Class ScanTask
+End Class

@@ -1,0 +1,3 @@
+Public Class SourceTextBox
+    Inherits TextBox
+End Class
