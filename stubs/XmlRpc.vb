@@ -33,14 +33,28 @@ Namespace CookComputing.XmlRpc
         Property Url As String
     End Interface
 
-    Public Class XmlRpcFaultException : Inherits Exception
-        Public ReadOnly FaultCode As Integer
-        Public ReadOnly FaultString As String
+    ''' <summary>Serializable, as Mono's remoting proxy copies the exception that a call raises.</summary>
+    <Serializable> Public Class XmlRpcFaultException : Inherits Exception
         Public Sub New(faultCode As Integer, faultString As String)
             MyBase.New(faultString)
-            Me.FaultCode = faultCode
-            Me.FaultString = faultString
+            Data("faultCode") = faultCode
         End Sub
+
+        Protected Sub New(info As Runtime.Serialization.SerializationInfo, context As Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+        End Sub
+
+        Public ReadOnly Property FaultCode As Integer
+            Get
+                Return CInt(Data("faultCode"))
+            End Get
+        End Property
+
+        Public ReadOnly Property FaultString As String
+            Get
+                Return Message
+            End Get
+        End Property
     End Class
 
     Public Class XmlRpcProxyGen
@@ -161,7 +175,9 @@ Namespace CookComputing.XmlRpc
             End If
             Dim struct = TryCast(v, Dictionary(Of String, Object))
             If struct Is Nothing Then Return Convert.ChangeType(v, type)
-            Dim o = Activator.CreateInstance(type)
+            ' A ValueType, not an Object: Visual Basic hands on a copy of a structure boxed in an Object,
+            ' and SetValue would fill that copy.
+            Dim o As ValueType = CType(Activator.CreateInstance(type), ValueType)
             For Each f In type.GetFields()
                 If struct.ContainsKey(MemberName(f)) Then f.SetValue(o, ToType(struct(MemberName(f)), f.FieldType))
             Next
