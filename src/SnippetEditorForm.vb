@@ -10,7 +10,7 @@ Partial Public NotInheritable Class SnippetEditorForm
 
         InitializeComponent()
         AddHandler Load, AddressOf SnippetEditorForm_Load
-        AddHandler Activated, AddressOf SnippetEditorForm_GotFocus
+        AddHandler GotFocus, AddressOf SnippetEditorForm_GotFocus
     End Sub
     Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
 
@@ -48,6 +48,9 @@ Partial Public NotInheritable Class SnippetEditorForm
         Using dialog
             dialog.ShowDialog(Me)
         End Using
+        ' The window has the focus again: under Mono neither GotFocus nor Activated fires when a
+        ' dialog closes by its own button, so GotFocus is raised here.
+        OnGotFocus(EventArgs.Empty)
     End Sub
 
     Private Sub ribbon_help_help_btn_updates_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ribbon_help_help_btn_updates.Click
