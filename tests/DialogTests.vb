@@ -6,7 +6,9 @@ Public Class DialogTests
         Settings.PastebinUsername = ""
         Settings.TinypasteUsername = "tiny"
         Settings.TinypastePassword = "pw"
+        Settings.SnipplrUrl = "http://127.0.0.1:" & FreePort() & "/xml-rpc.php"
         Using form = Shown(New SettingsForm)
+            Assert.True(Opens(Of SnippetScanForm)(AddressOf form.btn_snipplr_download.PerformClick))
             Assert.True(form.chb_snipplr.Checked)
             Assert.Equal("key1", form.txtb_snipplrKey.Text)
             Assert.False(form.chb_pastebin.Checked)
