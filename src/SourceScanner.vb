@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class SourceScanner
     Public Function Scan(ByVal kind As SnippetScanForm.SourceKind) As Integer
-        If kind = SnippetScanForm.SourceKind.Local Then Return IO.Directory.GetFiles(SnippetTree.LibraryFolder()).Length
+        If kind = SnippetScanForm.SourceKind.Local Then Return SnippetTree.FindSnippets("").Length
         Dim service As ISnippetService = CookComputing.XmlRpc.XmlRpcProxyGen.Create(Of ISnippetService)()
         If Settings.SnipplrUrl <> "" Then service.Url = Settings.SnipplrUrl
         If service.CheckKey(Settings.SnipplrKey) = 0 Then Throw New ArgumentException("invalid key")
